@@ -1,0 +1,17 @@
+# Sourced by start.sh and run-tests.sh: installs Mono, WinForms and Xvfb when missing, builds
+# the program and the video-service stand-in, and starts the stand-in on 127.0.0.1:$PORT with
+# http_proxy pointing at it.
+set -e
+cd "$(dirname "${BASH_SOURCE[0]}")"
+ROOT=$(pwd)
+if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || [ ! -e /usr/lib/mono/4.5/System.Windows.Forms.dll ]; then
+    apt-get update
+    DEBIAN_FRONTEND=noninteractive apt-get install -y mono-devel libmono-system-windows-forms4.0-cil xvfb
+fi
+dotnet build "$ROOT/stubs/VideoService/VideoService.vbproj" -nologo -v q
+PORT=${PORT:-8931}
+mono "$ROOT/stubs/VideoService/bin/Debug/net48/VideoService.exe" "$PORT" &
+SERVICE_PID=$!
+trap 'kill $SERVICE_PID 2>/dev/null' EXIT
+for i in $(seq 50); do (echo > /dev/tcp/127.0.0.1/$PORT) 2>/dev/null && break; sleep 0.2; done
+export http_proxy=http://127.0.0.1:$PORT

@@ -1,0 +1,6 @@
+#!/bin/bash
+# Builds and starts the program against the video-service stand-in (stopped when the program exits).
+source "$(dirname "$0")/setup.sh"
+dotnet build "$ROOT/src/ProjectYouTube.vbproj" -nologo -v q
+cd "$ROOT/src/bin/Debug/net48"
+if [ -n "$DISPLAY" ]; then mono ProjectYouTube.exe; else xvfb-run -a mono ProjectYouTube.exe; fi
