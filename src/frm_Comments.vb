@@ -29,9 +29,12 @@ Public Class frm_Comments
             ds.ReadXml(ioStream)
             wrs.Close()
             txtComments.Clear()
-            For Each row As DataRow In ds.Tables("comment").Rows
-                txtComments.AppendText(row.Item("author") & " (" & row.Item("time") & "): " & row.Item("text") & vbCrLf)
-            Next
+            ' A video without comments answers with an empty comment_list and so has no comment table.
+            If ds.Tables.Contains("comment") Then
+                For Each row As DataRow In ds.Tables("comment").Rows
+                    txtComments.AppendText(row.Item("author") & " (" & row.Item("time") & "): " & row.Item("text") & vbCrLf)
+                Next
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

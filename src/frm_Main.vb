@@ -14,8 +14,7 @@ Public Class frm_Main
     End Sub
 
     ''' <summary>
-    ''' Both list loaders write these shared fields, and Activated runs the two loaders on separate
-    ''' threads at the same time.
+    ''' Both list loaders write these shared fields; they run one after the other on the UI thread.
     ''' </summary>
     Dim wr As WebRequest
     Dim wrs As WebResponse
@@ -42,6 +41,7 @@ Public Class frm_Main
                 Movie.MovieID = row.Item("id")
                 Movie.Tags = row.Item("tags")
                 Movie.MovieURL = row.Item("url")
+                Movie.JustLink = row.Item("url")
                 Movie.Title = row.Item("title")
                 ' Each thumbnail is fetched synchronously, one request per row. A failed download
                 ' stops the loop, and the items added so far stay on the panel.
@@ -51,26 +51,9 @@ Public Class frm_Main
                 Movie.SetImage = New System.Drawing.Bitmap(IO)
                 Movie.AuthorName = row.Item("author")
                 Movie.Description = row.Item("description")
-                ' Minutes as a fraction, formatted to two places and split on ".": 150 seconds
-                ' gives 2.5, then "2.50", then {"2", "50"}, shown as "02:50". This assumes the
-                ' current culture formats with "." and no group separator. Otherwise mList(1) is
-                ' missing or wrong and the Catch ends the whole list.
-                Dim myLength As Double = row.Item("length_seconds") / 60
-                Dim str As String = FormatNumber(myLength, 2)
-                Dim mList() As String = Split(str, ".")
-                Dim sSecond As String = mList(1)
-
-                If Integer.Parse(sSecond) >= 60 Then
-                    mList(0) = CStr(Integer.Parse(mList(0)) + 1)
-                    sSecond = CStr(Integer.Parse(sSecond) - 60)
-                End If
-
-                ' Pads the minutes part to two digits, so 2 becomes "02".
-                If mList(0).Length = 1 Then
-                    mList(0) = "0" & mList(0)
-                End If
-
-                Movie.Time = mList(0) & ":" & sSecond
+                ' Whole minutes and the seconds left over, each two digits: 150 seconds gives "02:30".
+                Dim myLength As Integer = CInt(row.Item("length_seconds"))
+                Movie.Time = (myLength \ 60).ToString("00") & ":" & (myLength Mod 60).ToString("00")
                 Dim _v As Integer = row.Item("view_count")
                 Movie.Views = Format(_v, "###0,00") & " Views"
                 Dim st As Single = CSng(row.Item("rating_avg"))
@@ -193,21 +176,8 @@ Public Class frm_Main
                 Movie.SetImage = New System.Drawing.Bitmap(IO)
                 Movie.AuthorName = row.Item("author")
                 Movie.Description = row.Item("description")
-                Dim myLength As Double = row.Item("length_seconds") / 60
-                Dim str As String = FormatNumber(myLength, 2)
-                Dim mList() As String = Split(str, ".")
-                Dim sSecond As String = mList(1)
-
-                If Integer.Parse(sSecond) >= 60 Then
-                    mList(0) = CStr(Integer.Parse(mList(0)) + 1)
-                    sSecond = CStr(Integer.Parse(sSecond) - 60)
-                End If
-
-                If mList(0).Length = 1 Then
-                    mList(0) = "0" & mList(0)
-                End If
-
-                Movie.Time = mList(0) & ":" & sSecond
+                Dim myLength As Integer = CInt(row.Item("length_seconds"))
+                Movie.Time = (myLength \ 60).ToString("00") & ":" & (myLength Mod 60).ToString("00")
 
                 pnlPopular.Controls.Add(Movie)
                 y = y + 160
@@ -231,9 +201,10 @@ Public Class frm_Main
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Dim frm As New frm_Settings
-        ' ShowDialog blocks until the dialog closes. The main form is then activated again, which
-        ' runs the Activated handler.
+        ' ShowDialog blocks until the dialog closes. The Activated handler then reloads the lists
+        ' after OK; it is called here too, as the form is not always activated again.
         frm.ShowDialog()
+        frm_Main_Activated(Me, EventArgs.Empty)
     End Sub
 
     Private Sub frm_Main_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
@@ -242,10 +213,9 @@ Public Class frm_Main
             ' Without this, new items would be drawn over the old ones.
             pnlItms.Controls.Clear()
             pnlPopular.Controls.Clear()
-            Dim tred As New Thread(AddressOf GetFeaturedList)
-            tred.Start()
-            Dim tred2 As New Thread(AddressOf GetPopular)
-            tred2.Start()
+            ' On the UI thread, as in Load: tiles created on another thread neither paint nor respond.
+            GetFeaturedList()
+            GetPopular()
             ' Clearing the flag stops later activations from reloading the lists again.
             FocusFromSettings = False
         End If

@@ -132,6 +132,7 @@ Public Class frm_UserProfile
                     addYt.MovieID = Row("id")
                     addYt.Tags = Row("tags")
                     addYt.MovieURL = Row("url")
+                    addYt.JustLink = Row("url")
                     addYt.Title = Row("title")
 
                     Dim imgT As WebRequest = WebRequest.Create(Row("thumbnail_url"))

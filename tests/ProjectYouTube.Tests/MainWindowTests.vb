@@ -3,6 +3,50 @@ Public Class MainWindowTests
         ResetSettings()
     End Sub
 
+    ''' <summary>Each star as F (full), H (half) or D (dim), by the colour of its image.</summary>
+    Private Function Stars(ByVal tile As YouTubeItem) As String
+        Dim letters As String = ""
+        For Each star As Bitmap In {tile.Star1, tile.Star2, tile.Star3, tile.Star4, tile.Star5}
+            Dim colour As Color = star.GetPixel(0, 0)
+            letters &= If(colour = New Bitmap("full_star.gif").GetPixel(0, 0), "F", If(colour = New Bitmap("half.gif").GetPixel(0, 0), "H", "D"))
+        Next
+        Return letters
+    End Function
+
+    <Fact>
+    Public Sub Start_fills_both_lists_from_the_service()
+        Using main As New frm_Main
+            main.Show()
+            Dim featured = main.pnlItms.Controls.OfType(Of YouTubeItem)().ToList()
+            Dim popular = main.pnlPopular.Controls.OfType(Of YouTubeItem_Popular)().ToList()
+            Assert.Equal({"Puffins at dawn", "Sourdough in ten steps", "Kickflip practice", "Steam train at Goathland"}, featured.Select(Function(t) t.Title))
+            Assert.Equal({"Bowl session", "Sourdough in ten steps", "Croissant lamination", "Steam train at Goathland"}, popular.Select(Function(t) t.Title))
+            Assert.Equal({"alice", "15,320 Views", "210 Ratings", "02:30"}, {featured(0).AuthorName, featured(0).Views, featured(0).Ratings, featured(0).Time})
+            Assert.Equal({"01:05", "02:30", "01:05", "62:05"}, {featured(1).Time, popular(0).Time, popular(1).Time, popular(3).Time})
+            ' Ratings 4.5, 3, 0 and 5.
+            Assert.Equal({"FFFFH", "FFFDD", "HDDDD", "FFFFF"}, featured.Select(AddressOf Stars))
+            Assert.Equal(New Point(12, 16 + 136), featured(1).Location)
+            Assert.Equal(New Point(16, 8 + 160), popular(1).Location)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub An_empty_developer_id_is_refused_and_adds_no_tile()
+        Using main As New frm_Main
+            DevId = ""
+            Dim messages As Integer = 0
+            Using WhenShown("MessageBoxForm", Sub(f) messages += 1)
+                main.GetFeaturedList()
+            End Using
+            Using WhenShown("MessageBoxForm", Sub(f) messages += 1)
+                main.GetPopular()
+            End Using
+            Assert.Equal(2, messages)
+            Assert.Empty(main.pnlItms.Controls)
+            Assert.Empty(main.pnlPopular.Controls)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub About_opens_centred_and_its_OK_closes_it()
         Using main As New frm_Main
@@ -22,28 +66,33 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub Settings_show_the_file_OK_applies_edits_and_Cancel_changes_nothing()
+    Public Sub Settings_show_the_file_OK_applies_edits_and_reloads_and_Cancel_changes_nothing()
         Using main As New frm_Main
+            main.Show()
             Dim shown As String = Nothing
             Using WhenShown("frm_Settings", Sub(f)
                                                 Dim s As frm_Settings = f
                                                 shown = String.Join(",", s.nudFL.Value, s.nudPL.Value, s.nudFvL.Value, s.nudFrnds.Value, s.txtdevid.Text)
-                                                s.nudFL.Value = 2 : s.nudPL.Value = 1 : s.nudFvL.Value = 5 : s.nudFrnds.Value = 6 : s.txtdevid.Text = "other-id"
+                                                s.nudFL.Value = 2 : s.nudPL.Value = 3 : s.nudFvL.Value = 5 : s.nudFrnds.Value = 6 : s.txtdevid.Text = "other-id"
                                                 s.Button1.PerformClick()
                                             End Sub)
                 ClickLink(main.LinkLabel1)
             End Using
             Assert.Equal("4,4,3,3,local-dev-id", shown)
-            Assert.Equal("2,1,5,6,other-id", String.Join(",", FL, PL, FvL, Frnds, DevId))
+            Assert.Equal("2,3,5,6,other-id", String.Join(",", FL, PL, FvL, Frnds, DevId))
+            Assert.Equal(2, main.pnlItms.Controls.Count)
+            Assert.Equal(3, main.pnlPopular.Controls.Count)
+            Assert.All(main.pnlItms.Controls.Cast(Of Control).Concat(main.pnlPopular.Controls.Cast(Of Control)), Sub(t) Assert.False(t.InvokeRequired))
 
             Using WhenShown("frm_Settings", Sub(f)
                                                 Dim s As frm_Settings = f
-                                                s.nudFL.Value = 9 : s.txtdevid.Text = "cancelled"
+                                                s.nudFL.Value = 1 : s.txtdevid.Text = "cancelled"
                                                 s.Button2.PerformClick()
                                             End Sub)
                 ClickLink(main.LinkLabel1)
             End Using
-            Assert.Equal("2,1,5,6,other-id", String.Join(",", FL, PL, FvL, Frnds, DevId))
+            Assert.Equal("2,3,5,6,other-id", String.Join(",", FL, PL, FvL, Frnds, DevId))
+            Assert.Equal(2, main.pnlItms.Controls.Count)
         End Using
     End Sub
 End Class
