@@ -1,6 +1,5 @@
 # Sourced by start.sh and run-tests.sh: installs Mono, WinForms and Xvfb when missing, builds
-# the program and the video-service stand-in, and starts the stand-in on 127.0.0.1:$PORT with
-# http_proxy pointing at it.
+# and starts the video-service stand-in on 127.0.0.1:$PORT, and points http_proxy at it.
 set -e
 cd "$(dirname "${BASH_SOURCE[0]}")"
 ROOT=$(pwd)

@@ -5,10 +5,11 @@ Public Class MainWindowTests
 
     ''' <summary>Each star as F (full), H (half) or D (dim), by the colour of its image.</summary>
     Private Function Stars(ByVal tile As YouTubeItem) As String
+        Dim full As Color = New Bitmap("full_star.gif").GetPixel(0, 0), half As Color = New Bitmap("half.gif").GetPixel(0, 0)
         Dim letters As String = ""
         For Each star As Bitmap In {tile.Star1, tile.Star2, tile.Star3, tile.Star4, tile.Star5}
             Dim colour As Color = star.GetPixel(0, 0)
-            letters &= If(colour = New Bitmap("full_star.gif").GetPixel(0, 0), "F", If(colour = New Bitmap("half.gif").GetPixel(0, 0), "H", "D"))
+            letters &= If(colour = full, "F", If(colour = half, "H", "D"))
         Next
         Return letters
     End Function
