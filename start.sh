@@ -3,4 +3,4 @@
 source "$(dirname "$0")/setup.sh"
 dotnet build "$ROOT/src/ProjectYouTube.vbproj" -nologo -v q
 cd "$ROOT/src/bin/Debug/net48"
-if [ -n "$DISPLAY" ]; then mono ProjectYouTube.exe; else xvfb-run -a mono ProjectYouTube.exe; fi
+if [ -n "$DISPLAY" ]; then http_proxy=$PROXY mono ProjectYouTube.exe; else http_proxy=$PROXY xvfb-run -a mono ProjectYouTube.exe; fi
