@@ -51,9 +51,7 @@ Public Class frm_Main
                 Movie.SetImage = New System.Drawing.Bitmap(IO)
                 Movie.AuthorName = row.Item("author")
                 Movie.Description = row.Item("description")
-                ' Whole minutes and the seconds left over, each two digits: 150 seconds gives "02:30".
-                Dim myLength As Integer = CInt(row.Item("length_seconds"))
-                Movie.Time = (myLength \ 60).ToString("00") & ":" & (myLength Mod 60).ToString("00")
+                Movie.Time = FormatLength(CInt(row.Item("length_seconds")))
                 Dim _v As Integer = row.Item("view_count")
                 Movie.Views = Format(_v, "###0,00") & " Views"
                 Dim st As Single = CSng(row.Item("rating_avg"))
@@ -176,8 +174,7 @@ Public Class frm_Main
                 Movie.SetImage = New System.Drawing.Bitmap(IO)
                 Movie.AuthorName = row.Item("author")
                 Movie.Description = row.Item("description")
-                Dim myLength As Integer = CInt(row.Item("length_seconds"))
-                Movie.Time = (myLength \ 60).ToString("00") & ":" & (myLength Mod 60).ToString("00")
+                Movie.Time = FormatLength(CInt(row.Item("length_seconds")))
 
                 pnlPopular.Controls.Add(Movie)
                 y = y + 160
