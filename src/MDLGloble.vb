@@ -18,12 +18,4 @@ Module MDLGloble
         Frnds = CInt(ds.Tables(0).Rows(0).Item(3))
         DevId = CStr(ds.Tables(0).Rows(0).Item(4))
     End Sub
-
-    ''' <summary>
-    ''' A video's length as minutes:seconds, each two digits. Minutes are not wrapped into hours:
-    ''' 125 seconds gives "02:05", 3725 seconds gives "62:05".
-    ''' </summary>
-    Public Function FormatLength(ByVal seconds As Integer) As String
-        Return (seconds \ 60).ToString("00") & ":" & (seconds Mod 60).ToString("00")
-    End Function
 End Module

@@ -51,7 +51,9 @@ Public Class frm_Main
                 Movie.SetImage = New System.Drawing.Bitmap(IO)
                 Movie.AuthorName = row.Item("author")
                 Movie.Description = row.Item("description")
-                Movie.Time = FormatLength(CInt(row.Item("length_seconds")))
+                ' Whole minutes and the seconds left over, each two digits: 150 seconds gives "02:30".
+                Dim myLength As Integer = CInt(row.Item("length_seconds"))
+                Movie.Time = (myLength \ 60).ToString("00") & ":" & (myLength Mod 60).ToString("00")
                 Dim _v As Integer = row.Item("view_count")
                 Movie.Views = Format(_v, "###0,00") & " Views"
                 Dim st As Single = CSng(row.Item("rating_avg"))
@@ -174,7 +176,8 @@ Public Class frm_Main
                 Movie.SetImage = New System.Drawing.Bitmap(IO)
                 Movie.AuthorName = row.Item("author")
                 Movie.Description = row.Item("description")
-                Movie.Time = FormatLength(CInt(row.Item("length_seconds")))
+                Dim myLength As Integer = CInt(row.Item("length_seconds"))
+                Movie.Time = (myLength \ 60).ToString("00") & ":" & (myLength Mod 60).ToString("00")
 
                 pnlPopular.Controls.Add(Movie)
                 y = y + 160

@@ -145,7 +145,14 @@ Public Class frm_UserProfile
                     addYt.AuthorName = Row("author")
                     addYt.Description = Row("description")
 
-                    addYt.Time = FormatLength(CInt(Row("length_seconds")))
+                    ' Minutes are not wrapped into hours: 125 seconds gives "02:05", 3725 seconds
+                    ' gives "62:05".
+                    Dim tim1 As Integer = CInt(Row("length_seconds"))
+                    Dim s As String = (tim1 Mod 60).ToString("00")
+                    Dim s1 As String = (tim1 \ 60).ToString("00")
+                    Dim s2 As String = s1 & ":" & s
+
+                    addYt.Time = s2
                     Dim Num As Integer = Row("view_count")
                     ' The comma turns on digit grouping and the three zeros force at least three
                     ' digits. In a culture that groups with commas, 1234567 gives "1,234,567" and
