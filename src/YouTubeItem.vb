@@ -93,8 +93,10 @@ Public Class YouTubeItem
         End Get
 
         Set(ByVal Value As Image)
-            ' New Bitmap copies the image, so the caller may dispose its own. Nothing throws here.
-            picS1.Image = New Bitmap(Value)
+            ' New Bitmap copies the image, so the caller may dispose its own. Nothing clears the
+            ' star. The image shown before is disposed.
+            If picS1.Image IsNot Nothing Then picS1.Image.Dispose()
+            picS1.Image = If(Value Is Nothing, Nothing, New Bitmap(Value))
         End Set
     End Property
 
@@ -104,7 +106,8 @@ Public Class YouTubeItem
         End Get
 
         Set(ByVal Value As Image)
-            picS2.Image = New Bitmap(Value)
+            If picS2.Image IsNot Nothing Then picS2.Image.Dispose()
+            picS2.Image = If(Value Is Nothing, Nothing, New Bitmap(Value))
         End Set
     End Property
 
@@ -114,7 +117,8 @@ Public Class YouTubeItem
         End Get
 
         Set(ByVal Value As Image)
-            picS3.Image = New Bitmap(Value)
+            If picS3.Image IsNot Nothing Then picS3.Image.Dispose()
+            picS3.Image = If(Value Is Nothing, Nothing, New Bitmap(Value))
         End Set
     End Property
 
@@ -124,7 +128,8 @@ Public Class YouTubeItem
         End Get
 
         Set(ByVal Value As Image)
-            picS4.Image = New Bitmap(Value)
+            If picS4.Image IsNot Nothing Then picS4.Image.Dispose()
+            picS4.Image = If(Value Is Nothing, Nothing, New Bitmap(Value))
         End Set
     End Property
 
@@ -134,7 +139,8 @@ Public Class YouTubeItem
         End Get
 
         Set(ByVal Value As Image)
-            picS5.Image = New Bitmap(Value)
+            If picS5.Image IsNot Nothing Then picS5.Image.Dispose()
+            picS5.Image = If(Value Is Nothing, Nothing, New Bitmap(Value))
         End Set
     End Property
 
@@ -200,6 +206,7 @@ Public Class YouTubeItem
         ' the profile loads before the modal dialog opens.
         objfrm_uprofile.LinkLabel1_LinkClicked(sender, e)
         objfrm_uprofile.ShowDialog()
+        objfrm_uprofile.Dispose()
     End Sub
 
     Private Sub PBThmbNail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBThmbNail.Click

@@ -98,6 +98,7 @@ Public Class YouTubeItem_Popular
         ' This runs before ShowDialog because ShowDialog blocks until the profile window closes.
         Profile.LinkLabel1_LinkClicked(sender, e)
         Profile.ShowDialog()
+        Profile.Dispose()
     End Sub
 
     Private Sub PBThmbNail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBThmbNail.Click

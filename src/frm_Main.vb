@@ -30,6 +30,7 @@ Public Class frm_Main
             Dim ioStream As Stream = wrs.GetResponseStream
             Dim ds As New DataSet
             ds.ReadXml(ioStream)
+            wrs.Close()
             Dim y As Integer = 16
             Dim cnt As Integer = 0
 
@@ -47,7 +48,11 @@ Public Class frm_Main
                 ' stops the loop, and the items added so far stay on the panel.
                 Dim req As WebRequest = WebRequest.Create(row.Item("thumbnail_url"))
                 Dim rs As WebResponse = req.GetResponse
-                Dim IO As Stream = rs.GetResponseStream
+                ' The Bitmap keeps reading its stream, so it gets a copy and the response is closed.
+                Dim IO As Stream = New MemoryStream
+                rs.GetResponseStream.CopyTo(IO)
+                rs.Close()
+                IO.Position = 0
                 Movie.SetImage = New System.Drawing.Bitmap(IO)
                 Movie.AuthorName = row.Item("author")
                 Movie.Description = row.Item("description")
@@ -55,12 +60,12 @@ Public Class frm_Main
                 Dim myLength As Integer = CInt(row.Item("length_seconds"))
                 Movie.Time = (myLength \ 60).ToString("00") & ":" & (myLength Mod 60).ToString("00")
                 Dim _v As Integer = row.Item("view_count")
-                Movie.Views = Format(_v, "###0,00") & " Views"
+                Movie.Views = Format(_v, "#,##0") & " Views"
                 Dim st As Single = CSng(row.Item("rating_avg"))
                 ' Whole ratings show that many full stars. A value strictly between n and n+1
-                ' shows n full stars and a half. Ratings from 0.1 up to but not including 1, and
-                ' anything above 5, reach the Else branch and show no stars.
-                If st < 1 And st < 0.1 Then
+                ' shows n full stars and a half. A rating of 0, and anything above 5, reach the
+                ' Else branch and show no stars.
+                If st > 0 And st < 1 Then
                     ' These file names are relative to the working directory. A missing image
                     ' throws, and the rest of the list is skipped.
                     Movie.Star1 = New System.Drawing.Bitmap("half.gif")
@@ -130,7 +135,7 @@ Public Class frm_Main
                     Movie.Star5 = Nothing
                 End If
                 Dim _r As Integer = row.Item("rating_count")
-                Movie.Ratings = Format(_r, "###0,00") & " Ratings"
+                Movie.Ratings = Format(_r, "#,##0") & " Ratings"
                 pnlItms.Controls.Add(Movie)
                 ' Items are stacked 136 pixels apart, starting at 16.
                 y = y + 136
@@ -159,6 +164,7 @@ Public Class frm_Main
             Dim ioStream As Stream = wrs.GetResponseStream
             Dim ds As New DataSet
             ds.ReadXml(ioStream)
+            wrs.Close()
             ' Popular items start at 8 and are stacked 160 pixels apart.
             Dim y As Integer = 8
             Dim cnt As Integer = 0
@@ -172,7 +178,11 @@ Public Class frm_Main
                 Movie.Title = row.Item("title")
                 Dim req As WebRequest = WebRequest.Create(row.Item("thumbnail_url"))
                 Dim rs As WebResponse = req.GetResponse
-                Dim IO As Stream = rs.GetResponseStream
+                ' The Bitmap keeps reading its stream, so it gets a copy and the response is closed.
+                Dim IO As Stream = New MemoryStream
+                rs.GetResponseStream.CopyTo(IO)
+                rs.Close()
+                IO.Position = 0
                 Movie.SetImage = New System.Drawing.Bitmap(IO)
                 Movie.AuthorName = row.Item("author")
                 Movie.Description = row.Item("description")
@@ -211,8 +221,13 @@ Public Class frm_Main
         If FocusFromSettings Then
             ' Both panels are emptied first because each loader starts its y position over.
             ' Without this, new items would be drawn over the old ones.
+            Dim oldTiles As New ArrayList(pnlItms.Controls)
+            oldTiles.AddRange(pnlPopular.Controls)
             pnlItms.Controls.Clear()
             pnlPopular.Controls.Clear()
+            For Each tile As Control In oldTiles
+                tile.Dispose()
+            Next
             ' On the UI thread, as in Load: tiles created on another thread neither paint nor respond.
             GetFeaturedList()
             GetPopular()

@@ -55,6 +55,7 @@ Public Class frm_UserProfile
             Dim wrss As Stream = wrs.GetResponseStream
             Dim ds As New DataSet
             ds.ReadXml(CreateSafeReader(wrss))
+            wrs.Close()
 
             ' Each path is table.column in the schema ReadXml infers from the response. A missing
             ' element makes Add throw, and the bindings added before it stay in place.
@@ -125,6 +126,7 @@ Public Class frm_UserProfile
                 Dim wrss As Stream = wrs.GetResponseStream
                 Dim ds As New DataSet
                 ds.ReadXml(CreateSafeReader(wrss))
+                wrs.Close()
                 For Each Row As DataRow In ds.Tables("video").Rows
                     Dim addYt As New YouTubeItem
 
@@ -137,9 +139,12 @@ Public Class frm_UserProfile
 
                     Dim imgT As WebRequest = WebRequest.Create(Row("thumbnail_url"))
                     Dim img As WebResponse = imgT.GetResponse
-                    Dim imgS As Stream = img.GetResponseStream
                     ' A Bitmap built from a stream needs that stream for as long as the image is
-                    ' used.
+                    ' used, so it gets a copy and the response is closed.
+                    Dim imgS As Stream = New MemoryStream
+                    img.GetResponseStream.CopyTo(imgS)
+                    img.Close()
+                    imgS.Position = 0
                     addYt.SetImage = New Bitmap(imgS)
 
                     addYt.AuthorName = Row("author")
@@ -154,16 +159,15 @@ Public Class frm_UserProfile
 
                     addYt.Time = s2
                     Dim Num As Integer = Row("view_count")
-                    ' The comma turns on digit grouping and the three zeros force at least three
-                    ' digits. In a culture that groups with commas, 1234567 gives "1,234,567" and
-                    ' 7 gives "007".
-                    addYt.Views = Format(Num, "###0,00") & " Views"
+                    ' Digits are grouped: in a culture that groups with commas, 1234567 gives
+                    ' "1,234,567" and 7 gives "7".
+                    addYt.Views = Format(Num, "#,##0") & " Views"
 
                     ' A whole rating fills that many stars. A rating strictly between two whole
                     ' numbers fills the lower count and adds a half star, so 3.4 gives three full,
-                    ' one half and one dim. Ratings above 5 get no star images.
+                    ' one half and one dim. A rating of 0, and ratings above 5, get no star images.
                     Dim num4 As Single = Row("rating_avg")
-                    If num4 < 1 And num4 < 0.1 Then
+                    If num4 > 0 And num4 < 1 Then
                         ' The star images load by relative path from the working directory. A
                         ' missing file throws, which ends the whole list.
                         addYt.Star1 = New Bitmap("half.gif")
@@ -244,7 +248,7 @@ Public Class frm_UserProfile
                     End If
 
                     Dim Num2 As Integer = Row("rating_count")
-                    addYt.Ratings = Format(Num2, "###0,00") & " Ratings"
+                    addYt.Ratings = Format(Num2, "#,##0") & " Ratings"
 
                     f.Controls.Add(addYt)
 
@@ -262,6 +266,7 @@ Public Class frm_UserProfile
             End Try
             Cursor = Cursors.Default
             f.ShowDialog()
+            f.Dispose()
         End If
 
     End Sub
@@ -285,6 +290,7 @@ Public Class frm_UserProfile
                     Dim wrss As Stream = wrs.GetResponseStream
                     Dim ds As New DataSet
                     ds.ReadXml(CreateSafeReader(wrss))
+                    wrs.Close()
 
                     For Each Row As DataRow In ds.Tables("friend").Rows
                         Dim frT As New Friends
@@ -310,6 +316,7 @@ Public Class frm_UserProfile
                 End Try
                 Cursor = Cursors.Default
                 f.ShowDialog()
+                f.Dispose()
             End If
         End If
     End Sub

@@ -3,17 +3,6 @@ Public Class MainWindowTests
         ResetSettings()
     End Sub
 
-    ''' <summary>Each star as F (full), H (half) or D (dim), by the colour of its image.</summary>
-    Private Function Stars(ByVal tile As YouTubeItem) As String
-        Dim full As Color = New Bitmap("full_star.gif").GetPixel(0, 0), half As Color = New Bitmap("half.gif").GetPixel(0, 0)
-        Dim letters As String = ""
-        For Each star As Bitmap In {tile.Star1, tile.Star2, tile.Star3, tile.Star4, tile.Star5}
-            Dim colour As Color = star.GetPixel(0, 0)
-            letters &= If(colour = full, "F", If(colour = half, "H", "D"))
-        Next
-        Return letters
-    End Function
-
     <Fact>
     Public Sub Start_fills_both_lists_from_the_service()
         Using main As New frm_Main
@@ -25,9 +14,21 @@ Public Class MainWindowTests
             Assert.Equal({"alice", "15,320 Views", "210 Ratings", "02:30"}, {featured(0).AuthorName, featured(0).Views, featured(0).Ratings, featured(0).Time})
             Assert.Equal({"01:05", "02:30", "01:05", "62:05"}, {featured(1).Time, popular(0).Time, popular(1).Time, popular(3).Time})
             ' Ratings 4.5, 3, 0 and 5.
-            Assert.Equal({"FFFFH", "FFFDD", "HDDDD", "FFFFF"}, featured.Select(AddressOf Stars))
+            Assert.Equal({"FFFFH", "FFFDD", "-----", "FFFFF"}, featured.Select(AddressOf Stars))
             Assert.Equal(New Point(12, 16 + 136), featured(1).Location)
             Assert.Equal(New Point(16, 8 + 160), popular(1).Location)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_loaded_list_and_thumbnail_leave_both_connections_free()
+        Using main As New frm_Main
+            PL = 1
+            main.GetPopular()
+            ' Two connections to a host: this third request waits unless both responses were closed.
+            Dim probe As System.Net.WebRequest = System.Net.WebRequest.Create("http://www.youtube.com/thumbs/v1.gif")
+            probe.Timeout = 3000
+            probe.GetResponse().Close()
         End Using
     End Sub
 

@@ -62,6 +62,17 @@ Public Class ProfileTests
             ClickLink(profile.lnkFav)
         End Using
         Assert.False(opened)
+
+        ' Ratings 0.5 and 0; the rating counts 3 and 0 show no padding zeros.
+        Dim shown As String()() = Nothing, messages As Integer = 0
+        profile.txtuser.Text = "carol"
+        Using WhenShown("MessageBoxForm", Sub(f) messages += 1)
+            Using WhenShown("frm_fvVideos", Sub(f) shown = f.Controls.OfType(Of YouTubeItem)().Select(Function(t) {Stars(t), t.Views, t.Ratings}).ToArray())
+                ClickLink(profile.lnkFav)
+            End Using
+        End Using
+        Assert.Equal(0, messages)
+        Assert.Equal({New String() {"HDDDD", "120 Views", "3 Ratings"}, New String() {"-----", "4,410 Views", "0 Ratings"}}, shown)
     End Sub
 
     <Fact>

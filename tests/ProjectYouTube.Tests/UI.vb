@@ -33,6 +33,17 @@ Module UI
         Return tm
     End Function
 
+    ''' <summary>Each star as F (full), H (half), D (dim) or - (none), by the colour of its image.</summary>
+    Function Stars(ByVal tile As YouTubeItem) As String
+        Dim full As Color = New Bitmap("full_star.gif").GetPixel(0, 0), half As Color = New Bitmap("half.gif").GetPixel(0, 0)
+        Dim letters As String = ""
+        For Each star As Bitmap In {tile.Star1, tile.Star2, tile.Star3, tile.Star4, tile.Star5}
+            Dim colour As Color = If(star Is Nothing, Color.Empty, star.GetPixel(0, 0))
+            letters &= If(star Is Nothing, "-", If(colour = full, "F", If(colour = half, "H", "D")))
+        Next
+        Return letters
+    End Function
+
     ''' <summary>Settings as settings.xml holds them, whatever an earlier test applied.</summary>
     Sub ResetSettings()
         ds = New DataSet
