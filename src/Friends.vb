@@ -42,7 +42,7 @@ Public Class Friends
         End Set
     End Property
 
-    Public Property a() As String
+    Public Property FriendCount() As String
         Get
             Return Me.lblFriends.Text
         End Get

@@ -299,7 +299,7 @@ Public Class frm_UserProfile
                         frT.Buddy = Row("user")
                         frT.Uploads = Row("video_upload_count")
                         frT.Favorits = Row("favorite_count")
-                        frT.a = Row("friend_count")
+                        frT.FriendCount = Row("friend_count")
 
                         f.pnlFriends.Controls.Add(frT)
 

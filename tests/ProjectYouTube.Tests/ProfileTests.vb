@@ -82,7 +82,7 @@ Public Class ProfileTests
         Dim entries As String() = Nothing
         Using WhenShown("frm_friends", Sub(f)
                                            entries = CType(f, frm_friends).pnlFriends.Controls.OfType(Of Friends)().
-                                               Select(Function(e) String.Join(" ", e.Buddy, e.Uploads, e.Favorits, e.a, e.Top)).ToArray()
+                                               Select(Function(e) String.Join(" ", e.Buddy, e.Uploads, e.Favorits, e.FriendCount, e.Top)).ToArray()
                                        End Sub)
             ClickLink(profile.LinkLabel2)
         End Using
