@@ -6,7 +6,7 @@ Imports System
 Public Class YouTubeItem
     Inherits System.Windows.Forms.UserControl
     Dim plink As String
-    Dim pstr As String
+    Dim pJustLink As String
     Dim p_id As String
     Dim pTag As String
     Public Sub New()
@@ -170,11 +170,11 @@ Public Class YouTubeItem
     ''' </summary>
     Public Property JustLink() As String
         Get
-            Return (Me.pstr)
+            Return (Me.pJustLink)
         End Get
 
         Set(ByVal Value As String)
-            pstr = Value
+            pJustLink = Value
         End Set
     End Property
 
@@ -213,7 +213,7 @@ Public Class YouTubeItem
         Dim objfrm As New frm_ViewMovie
         objfrm.Text = Title + " - " + "Playing..."
         ' Each click opens a new non-modal window.
-        objfrm.ytmovie.Navigate(pstr)
+        objfrm.ytmovie.Navigate(pJustLink)
         objfrm.Show()
     End Sub
 

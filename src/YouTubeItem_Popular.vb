@@ -69,10 +69,10 @@ Public Class YouTubeItem_Popular
 
     Public Property JustLink() As String
         Get
-            Return pstr
+            Return pJustLink
         End Get
         Set(ByVal newstr As String)
-            pstr = newstr
+            pJustLink = newstr
         End Set
     End Property
 
@@ -89,7 +89,7 @@ Public Class YouTubeItem_Popular
     ''' These stay Nothing until the owner sets MovieURL, JustLink and MovieID.
     ''' </summary>
     Dim plink As String
-    Dim pstr As String
+    Dim pJustLink As String
     Dim pid As String
 
     Private Sub lnkName_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkName.LinkClicked
@@ -104,9 +104,9 @@ Public Class YouTubeItem_Popular
     Private Sub PBThmbNail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBThmbNail.Click
         Dim ViewMovieFrm As New frm_ViewMovie
         ViewMovieFrm.Text = Title & " - Playing..."
-        ' The thumbnail opens JustLink (pstr), while the title opens MovieURL (plink), so both
+        ' The thumbnail opens JustLink (pJustLink), while the title opens MovieURL (plink), so both
         ' must be set for both clicks to play.
-        ViewMovieFrm.ytmovie.Navigate(pstr)
+        ViewMovieFrm.ytmovie.Navigate(pJustLink)
         ' Show is not modal, so each click opens another player window alongside the list.
         ViewMovieFrm.Show()
     End Sub
