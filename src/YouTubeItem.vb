@@ -229,7 +229,7 @@ Public Class YouTubeItem
     ''' This handles MouseEnter, so the tooltip picks up the current Tags each time the pointer
     ''' enters. An unset Tags shows just "Tags: ".
     ''' </summary>
-    Private Sub YouTubeItem_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseEnter
+    Private Sub YouTubeItem_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseEnter
         ttTags.SetToolTip(Me, "Tags: " + pTag)
     End Sub
 
