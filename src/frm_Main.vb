@@ -59,8 +59,8 @@ Public Class frm_Main
                 ' Whole minutes and the seconds left over, each two digits: 150 seconds gives "02:30".
                 Dim myLength As Integer = CInt(row.Item("length_seconds"))
                 Movie.Time = (myLength \ 60).ToString("00") & ":" & (myLength Mod 60).ToString("00")
-                Dim _v As Integer = row.Item("view_count")
-                Movie.Views = Format(_v, "#,##0") & " Views"
+                Dim views As Integer = row.Item("view_count")
+                Movie.Views = Format(views, "#,##0") & " Views"
                 Dim st As Single = CSng(row.Item("rating_avg"))
                 ' Whole ratings show that many full stars. A value strictly between n and n+1
                 ' shows n full stars and a half. A rating of 0, and anything above 5, reach the
@@ -134,8 +134,8 @@ Public Class frm_Main
                     Movie.Star4 = Nothing
                     Movie.Star5 = Nothing
                 End If
-                Dim _r As Integer = row.Item("rating_count")
-                Movie.Ratings = Format(_r, "#,##0") & " Ratings"
+                Dim ratingCount As Integer = row.Item("rating_count")
+                Movie.Ratings = Format(ratingCount, "#,##0") & " Ratings"
                 pnlItms.Controls.Add(Movie)
                 ' Items are stacked 136 pixels apart, starting at 16.
                 y = y + 136

@@ -152,22 +152,18 @@ Public Class frm_UserProfile
 
                     ' Minutes are not wrapped into hours: 125 seconds gives "02:05", 3725 seconds
                     ' gives "62:05".
-                    Dim tim1 As Integer = CInt(Row("length_seconds"))
-                    Dim s As String = (tim1 Mod 60).ToString("00")
-                    Dim s1 As String = (tim1 \ 60).ToString("00")
-                    Dim s2 As String = s1 & ":" & s
-
-                    addYt.Time = s2
-                    Dim Num As Integer = Row("view_count")
+                    Dim myLength As Integer = CInt(Row("length_seconds"))
+                    addYt.Time = (myLength \ 60).ToString("00") & ":" & (myLength Mod 60).ToString("00")
+                    Dim views As Integer = Row("view_count")
                     ' Digits are grouped: in a culture that groups with commas, 1234567 gives
                     ' "1,234,567" and 7 gives "7".
-                    addYt.Views = Format(Num, "#,##0") & " Views"
+                    addYt.Views = Format(views, "#,##0") & " Views"
 
                     ' A whole rating fills that many stars. A rating strictly between two whole
                     ' numbers fills the lower count and adds a half star, so 3.4 gives three full,
                     ' one half and one dim. A rating of 0, and ratings above 5, get no star images.
-                    Dim num4 As Single = Row("rating_avg")
-                    If num4 > 0 And num4 < 1 Then
+                    Dim rating As Single = Row("rating_avg")
+                    If rating > 0 And rating < 1 Then
                         ' The star images load by relative path from the working directory. A
                         ' missing file throws, which ends the whole list.
                         addYt.Star1 = New Bitmap("half.gif")
@@ -176,63 +172,63 @@ Public Class frm_UserProfile
                         addYt.Star4 = New Bitmap("dim.gif")
                         addYt.Star5 = New Bitmap("dim.gif")
 
-                    ElseIf num4 = 1 Then
+                    ElseIf rating = 1 Then
                         addYt.Star1 = New Bitmap("full_star.gif")
                         addYt.Star2 = New Bitmap("dim.gif")
                         addYt.Star3 = New Bitmap("dim.gif")
                         addYt.Star4 = New Bitmap("dim.gif")
                         addYt.Star5 = New Bitmap("dim.gif")
 
-                    ElseIf num4 > 1 And num4 < 2 Then
+                    ElseIf rating > 1 And rating < 2 Then
                         addYt.Star1 = New Bitmap("full_star.gif")
                         addYt.Star2 = New Bitmap("half.gif")
                         addYt.Star3 = New Bitmap("dim.gif")
                         addYt.Star4 = New Bitmap("dim.gif")
                         addYt.Star5 = New Bitmap("dim.gif")
 
-                    ElseIf num4 = 2 Then
+                    ElseIf rating = 2 Then
                         addYt.Star1 = New Bitmap("full_star.gif")
                         addYt.Star2 = New Bitmap("full_star.gif")
                         addYt.Star3 = New Bitmap("dim.gif")
                         addYt.Star4 = New Bitmap("dim.gif")
                         addYt.Star5 = New Bitmap("dim.gif")
 
-                    ElseIf num4 > 2 And num4 < 3 Then
+                    ElseIf rating > 2 And rating < 3 Then
                         addYt.Star1 = New Bitmap("full_star.gif")
                         addYt.Star2 = New Bitmap("full_star.gif")
                         addYt.Star3 = New Bitmap("half.gif")
                         addYt.Star4 = New Bitmap("dim.gif")
                         addYt.Star5 = New Bitmap("dim.gif")
 
-                    ElseIf num4 = 3 Then
+                    ElseIf rating = 3 Then
                         addYt.Star1 = New Bitmap("full_star.gif")
                         addYt.Star2 = New Bitmap("full_star.gif")
                         addYt.Star3 = New Bitmap("full_star.gif")
                         addYt.Star4 = New Bitmap("dim.gif")
                         addYt.Star5 = New Bitmap("dim.gif")
 
-                    ElseIf num4 > 3 And num4 < 4 Then
+                    ElseIf rating > 3 And rating < 4 Then
                         addYt.Star1 = New Bitmap("full_star.gif")
                         addYt.Star2 = New Bitmap("full_star.gif")
                         addYt.Star3 = New Bitmap("full_star.gif")
                         addYt.Star4 = New Bitmap("half.gif")
                         addYt.Star5 = New Bitmap("dim.gif")
 
-                    ElseIf num4 = 4 Then
+                    ElseIf rating = 4 Then
                         addYt.Star1 = New Bitmap("full_star.gif")
                         addYt.Star2 = New Bitmap("full_star.gif")
                         addYt.Star3 = New Bitmap("full_star.gif")
                         addYt.Star4 = New Bitmap("full_star.gif")
                         addYt.Star5 = New Bitmap("dim.gif")
 
-                    ElseIf num4 > 4 And num4 < 5 Then
+                    ElseIf rating > 4 And rating < 5 Then
                         addYt.Star1 = New Bitmap("full_star.gif")
                         addYt.Star2 = New Bitmap("full_star.gif")
                         addYt.Star3 = New Bitmap("full_star.gif")
                         addYt.Star4 = New Bitmap("full_star.gif")
                         addYt.Star5 = New Bitmap("half.gif")
 
-                    ElseIf num4 = 5 Then
+                    ElseIf rating = 5 Then
                         addYt.Star1 = New Bitmap("full_star.gif")
                         addYt.Star2 = New Bitmap("full_star.gif")
                         addYt.Star3 = New Bitmap("full_star.gif")
@@ -247,8 +243,8 @@ Public Class frm_UserProfile
                         addYt.Star5 = Nothing
                     End If
 
-                    Dim Num2 As Integer = Row("rating_count")
-                    addYt.Ratings = Format(Num2, "#,##0") & " Ratings"
+                    Dim ratingCount As Integer = Row("rating_count")
+                    addYt.Ratings = Format(ratingCount, "#,##0") & " Ratings"
 
                     f.Controls.Add(addYt)
 
